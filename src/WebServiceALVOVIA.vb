@@ -9,8 +9,7 @@ Imports System.Windows.Forms
 ''' service call and returns the result as a FatelReturn. The send methods are the exception, since
 ''' they may make several calls.
 ''' </summary>
-<Runtime.InteropServices.ClassInterface(Runtime.InteropServices.ClassInterfaceType.None), _
-ComClass(WebServiceALVOVIA.ClassId, WebServiceALVOVIA.InterfaceId, WebServiceALVOVIA.EventsId)> _
+<ComClass(WebServiceALVOVIA.ClassId, WebServiceALVOVIA.InterfaceId, WebServiceALVOVIA.EventsId)> _
 Public Class WebServiceALVOVIA
 
     ''' <summary>
@@ -1001,7 +1000,7 @@ Public Class WebServiceALVOVIA
         Dim converterFunc As Converter = New Converter
         Dim ids() As String = converterFunc.ObjectToStringArray(id)
         Try
-            ris = service.valDocument(token, ids)
+            ris = service.valDocumentDF(token, ids)
         Catch ex As Exception
             Msg(ex.Message, "Errore Validazione Documento DF")
         End Try
