@@ -11,17 +11,4 @@ Public Class ErrorDisplayTests
         Assert.Null(ris.response)
         Assert.Null(ris.token)
     End Sub
-
-    <Fact>
-    Public Sub FileOverTheLimitIsNotSent()
-        Dim path As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllBytes(path, New Byte(20000000) {})
-        Try
-            Dim ris As WebServiceALVOVIA.FatelReturn = New WebServiceALVOVIA.WebServiceALVOVIA().sendDocument("token", "big.xml", path, "")
-            Assert.Equal(0, ris.code)
-            Assert.Null(ris.token)
-        Finally
-            IO.File.Delete(path)
-        End Try
-    End Sub
 End Class

@@ -31,6 +31,38 @@ Public Class StubFixture
         End If
         Return ws
     End Function
+
+    ''' <summary>
+    ''' A temporary invoice file of this supplier, for that cessionario and codice destinatario.
+    ''' </summary>
+    Public Shared Function Fattura(ByVal idCodice As String, Optional ByVal cessionario As String = "09876543210", Optional ByVal destinatario As String = "ABC1234") As String
+        Return TempFile(Text.Encoding.UTF8.GetBytes(
+            <FatturaElettronica>
+                <FatturaElettronicaHeader>
+                    <DatiTrasmissione><CodiceDestinatario><%= destinatario %></CodiceDestinatario></DatiTrasmissione>
+                    <CedentePrestatore><DatiAnagrafici>
+                        <IdFiscaleIVA><IdPaese>IT</IdPaese><IdCodice><%= idCodice %></IdCodice></IdFiscaleIVA>
+                        <CodiceFiscale>CF<%= idCodice %></CodiceFiscale>
+                    </DatiAnagrafici></CedentePrestatore>
+                    <CessionarioCommittente><DatiAnagrafici>
+                        <IdFiscaleIVA><IdPaese>IT</IdPaese><IdCodice><%= cessionario %></IdCodice></IdFiscaleIVA>
+                    </DatiAnagrafici></CessionarioCommittente>
+                </FatturaElettronicaHeader>
+            </FatturaElettronica>.ToString()))
+    End Function
+
+    Public Shared Function TempFile(ByVal content As Byte()) As String
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(path, content)
+        Return path
+    End Function
+
+    ''' <summary>
+    ''' The id, or another attribute, of the first documento in a reply.
+    ''' </summary>
+    Public Shared Function Documento(ByVal ris As WebServiceALVOVIA.FatelReturn, Optional ByVal attribute As String = "id") As String
+        Return XElement.Parse(ris.response).DescendantsAndSelf("documento").First().Attribute(attribute)?.Value
+    End Function
 End Class
 
 <CollectionDefinition("stub")>
