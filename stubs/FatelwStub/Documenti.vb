@@ -255,8 +255,7 @@ Partial Public Class FatelwServer
     End Function
 
     ''' <summary>
-    ''' The document, then its notifications (and the descriptor, with allegato). On FP the caller
-    ''' idUserExt marks it downloaded, and unsignP7M takes a CMS-signed .p7m out of its envelope.
+    ''' The document, then its notifications; unsignP7M takes a CMS-signed .p7m out of its envelope.
     ''' </summary>
     Private Function FileList(ByVal r As Richiesta, ByVal d As Documento) As List(Of KeyValuePair(Of String, Byte()))
         Dim nome As String = d.FileName
@@ -276,6 +275,10 @@ Partial Public Class FatelwServer
         Return <file name=<%= file.Key %>><%= Convert.ToBase64String(file.Value) %></file>
     End Function
 
+    ''' <summary>
+    ''' The document file, or all its files (with the descriptor, for allegato); a caller's
+    ''' idUserExt marks the document downloaded.
+    ''' </summary>
     Private Function Scarica(ByVal r As Richiesta, ByVal canale As String, ByVal tutti As Boolean, ByVal allegato As Boolean) As Risposta
         Dim d As Documento = Trova(r.Str("id"), canale)
         If d Is Nothing Then Return New Risposta(3)

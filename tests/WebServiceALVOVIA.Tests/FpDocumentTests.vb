@@ -69,4 +69,15 @@ Public Class FpDocumentTests
         Assert.Equal("esito_EC_001.xml", XElement.Parse(ws.getFatturaFile(token, id, 1).response).@name)
         Assert.Equal(3, ws.getFatturaFile(token, id, 2).code)
     End Sub
+
+    <Fact>
+    Public Sub UnsignP7MTakesTheInvoiceOutOfItsSignature()
+        Dim firmata As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "firmata.xml.p7m")
+        Dim id As String = StubFixture.Documento(ws.sendDocumentFP(token, "firmata.xml.p7m", firmata, "", ""))
+        Dim busta As XElement = XElement.Parse(ws.getDocumentFileFP(token, id, "gestionale", False).response)
+        Assert.Equal(IO.File.ReadAllBytes(firmata), Convert.FromBase64String(busta.Value))
+        Dim fattura As XElement = XElement.Parse(ws.getDocumentFileFP(token, id, "gestionale", True).response)
+        Assert.Equal("firmata.xml", fattura.@name)
+        Assert.Equal("<FatturaElettronica><Firmata/></FatturaElettronica>", Text.Encoding.UTF8.GetString(Convert.FromBase64String(fattura.Value)))
+    End Sub
 End Class
