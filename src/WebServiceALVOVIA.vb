@@ -1882,6 +1882,13 @@ Public Class WebServiceALVOVIA
         Dim txtMessage As New TextBox
         txtMessage.Text = strMessage
         txtMessage.Show()
+        ' A TextBox only appears inside a window, so it goes in a form titled strTitle.
+        txtMessage.Multiline = True
+        txtMessage.Dock = DockStyle.Fill
+        Dim frmMessage As New Form
+        frmMessage.Text = strTitle
+        frmMessage.Controls.Add(txtMessage)
+        frmMessage.Show()
     End Sub
 
     ''' <summary>
@@ -2010,14 +2017,14 @@ Public Class WebServiceALVOVIA
             ' Connect.
             ris = service.getHub(userName, password)
 
-            If ris IsNot "" Then
+            If ris.response <> "" Then
                 doc.LoadXml(ris.response.ToString)
 
                 ' Only the first url element is used. If the response has none, Item(0) is
                 ' Nothing, and reading InnerText throws into the Catch below.
                 Dim p As String = doc.GetElementsByTagName("url").Item(0).InnerText
 
-                If p IsNot "" Then
+                If p <> "" Then
                     ' The WSDL path is appended to the hub address. A url of X becomes
                     ' X/services/fatelwV2?wsdl.
                     Return p & "/services/fatelwV2?wsdl"
