@@ -526,7 +526,6 @@ Public Class WebServiceALVOVIA
     ''' </summary>
     Public Function getDocumentsList(ByVal token As String, ByVal dateFrom As String, ByVal dateTo As String, ByVal idPaese As String, ByVal idCodice As String, ByVal codiceFiscale As String, ByVal Stato As String) As FatelReturn
         Dim ris As New WSValnotia1.fatelwV2Return
-        Dim Responseris As New FatelReturn
         Try
             ris = service.getDocumentsList(token, dateFrom, dateTo, idPaese, idCodice, codiceFiscale, Stato)
         Catch ex As Exception
@@ -1471,7 +1470,6 @@ Public Class WebServiceALVOVIA
     ''' </summary>
     Public Function getDocumentsListFP(ByVal token As String, ByVal allDocuments As Boolean, ByVal dateFrom As String, ByVal dateTo As String, ByVal idCessionario As String) As FatelReturn
         Dim ris As New WSValnotia1.fatelwV2Return
-        Dim Responseris As New FatelReturn
         Try
             ris = service.getDocumentsListFP(token, allDocuments, dateFrom, dateTo, idCessionario)
         Catch ex As Exception
@@ -1486,7 +1484,6 @@ Public Class WebServiceALVOVIA
     ''' </summary>
     Public Function getDocumentsListFPCD(ByVal token As String, ByVal allDocuments As Boolean, ByVal dateFrom As String, ByVal dateTo As String, ByVal idCessionario As String, ByVal codiceDestinatario As String) As FatelReturn
         Dim ris As New WSValnotia1.fatelwV2Return
-        Dim Responseris As New FatelReturn
         Try
             ris = service.getDocumentsListFPCD(token, allDocuments, dateFrom, dateTo, idCessionario, codiceDestinatario)
         Catch ex As Exception
@@ -2018,7 +2015,7 @@ Public Class WebServiceALVOVIA
             ris = service.getHub(userName, password)
 
             If ris.response <> "" Then
-                doc.LoadXml(ris.response.ToString)
+                doc.LoadXml(ris.response)
 
                 ' Only the first url element is used. If the response has none, Item(0) is
                 ' Nothing, and reading InnerText throws into the Catch below.
